@@ -1,0 +1,239 @@
+'Opens vehicleForm as the program does, against the running DataService stand-in.
+Public Class vehicleFormTests
+    Implements IDisposable
+
+    Private Shared ReadOnly carsFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, _
+        "..", "..", "..", "..", "stubs", "DataService", "App_Data", "Cars.xml")
+
+    Private form As vehicleForm
+
+    'each test starts from two vehicles, A1 and B2, with one customer each
+    Public Sub New()
+        Dim cars As New CarsDataSet1()
+        Dim a1 = cars.Vehicle.AddVehicleRow("A1", "Ford", "Focus", "S")
+        Dim b2 = cars.Vehicle.AddVehicleRow("B2", "Honda", "Accord", "M")
+        cars.Customer.AddCustomerRow("Smith", "Ann", "555-0101", "1 Main St", "Austin", "TX", "78701", a1, "D111", #1/5/2026#)
+        cars.Customer.AddCustomerRow("Jones", "Bob", "555-0102", "2 Elm St", "Dallas", "TX", "75201", b2, "D222", #2/6/2026#)
+        Directory.CreateDirectory(Path.GetDirectoryName(carsFile))
+        cars.WriteXml(carsFile)
+        form = OpenForm()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+            open.Dispose()
+        Next
+    End Sub
+
+    Private Function OpenForm() As vehicleForm
+        Dim opened As New vehicleForm()
+        opened.Show()
+        Application.DoEvents()
+        Return opened
+    End Function
+
+    'the phones of the customers in the grid
+    Private Function Customers(ByVal shown As vehicleForm) As IEnumerable(Of Object)
+        Return CType(shown.CustomerDataGridView1.DataSource, BindingSource).Cast(Of DataRowView).Select(Function(row) row("Phone"))
+    End Function
+
+    'the dataset the form loaded from the service
+    Private Function Cars(ByVal shown As vehicleForm) As DataSet
+        Return CType(CType(CType(shown.CustomerDataGridView1.DataSource, BindingSource).DataSource, BindingSource).DataSource, DataSet)
+    End Function
+
+    'types into a box as a user does: the box takes the focus first
+    Private Sub Type(ByVal box As TextBox, ByVal text As String)
+        box.Focus()
+        box.Text = text
+    End Sub
+
+    'clicks as a user does: the button takes the focus, so the box left is validated first
+    Private Sub Click(ByVal button As Button)
+        button.Focus()
+        button.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    'runs the action and answers the message box it shows; returns the box's caption
+    Private Function Answer(ByVal reply As DialogResult, ByVal action As Action) As String
+        Dim caption As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If box.Modal Then
+                                           timer.Stop()
+                                           caption = box.Text
+                                           box.DialogResult = reply
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        action()
+        timer.Stop()
+        Return caption
+    End Function
+
+    Private Sub AssertShows(ByVal shown As vehicleForm, ByVal record As String, ByVal fields As String)
+        Assert.Equal(record, shown.recordDetailsLabel.Text)
+        Assert.Equal(fields, String.Join(" ", shown.Inv_IDTextBox.Text, shown.Manuf_NameTextBox.Text, _
+                                         shown.ModelTextBox.Text, shown.CarSizeTextBox.Text))
+    End Sub
+
+    <Fact>
+    Public Sub Load_ShowsFirstVehicleAndOnlyItsCustomers()
+        AssertShows(form, "1 of 2", "A1 Ford Focus S")
+        Assert.Equal({"555-0101"}, Customers(form))
+    End Sub
+
+    <Fact>
+    Public Sub Navigate_MovesAndWrapsAround()
+        Click(form.lastButton)
+        AssertShows(form, "2 of 2", "B2 Honda Accord M")
+        Assert.Equal({"555-0102"}, Customers(form))
+        Click(form.firstButton)
+        AssertShows(form, "1 of 2", "A1 Ford Focus S")
+        Click(form.previousButton)
+        AssertShows(form, "2 of 2", "B2 Honda Accord M")
+        Click(form.previousButton)
+        AssertShows(form, "1 of 2", "A1 Ford Focus S")
+        Click(form.nextButton)
+        AssertShows(form, "2 of 2", "B2 Honda Accord M")
+        Click(form.nextButton)
+        AssertShows(form, "1 of 2", "A1 Ford Focus S")
+    End Sub
+
+    'Mono's BindingSource.AddNew moves to the new row only when the list was empty
+    <Fact>
+    Public Sub Add_SaveKeepsTheNewVehicle()
+        Click(form.deleteButton)
+        Click(form.deleteButton)
+        Click(form.addButton)
+        Type(form.Inv_IDTextBox, "C3")
+        Type(form.Manuf_NameTextBox, "Kia")
+        Type(form.ModelTextBox, "Rio")
+        Type(form.CarSizeTextBox, "L")
+        Click(form.saveButton)
+        AssertShows(form, "1 of 1", "C3 Kia Rio L")
+        Assert.True(form.navigateGroupBox.Enabled)
+        Assert.True(form.Inv_IDTextBox.ReadOnly)
+    End Sub
+
+    <Fact>
+    Public Sub Edit_CancelPutsTheOldValueBackAndSaveKeepsTheChange()
+        Click(form.editButton)
+        Type(form.ModelTextBox, "Escort")
+        Type(form.CarSizeTextBox, "M")
+        Click(form.editButton)
+        AssertShows(form, "1 of 2", "A1 Ford Focus S")
+        Click(form.editButton)
+        Type(form.ModelTextBox, "Fiesta")
+        Click(form.saveButton)
+        Click(form.nextButton)
+        Click(form.firstButton)
+        AssertShows(form, "1 of 2", "A1 Ford Fiesta S")
+    End Sub
+
+    <Fact>
+    Public Sub Delete_RemovesTheVehicleWithItsCustomers()
+        Click(form.deleteButton)
+        AssertShows(form, "1 of 1", "B2 Honda Accord M")
+        Assert.Equal({"555-0102"}, Cars(form).Tables("Customer").Select().Select(Function(row) row("Phone")))
+    End Sub
+
+    <Fact>
+    Public Sub FileSave_SendsTheChangesToTheService()
+        Click(form.editButton)
+        Type(form.ModelTextBox, "Fiesta")
+        Click(form.saveButton)
+        Click(form.lastButton)
+        Click(form.deleteButton)
+        form.SaveToolStripMenuItem.PerformClick()
+        Dim reopened = OpenForm()
+        AssertShows(reopened, "1 of 1", "A1 Ford Fiesta S")
+        Assert.Equal({"555-0101"}, Cars(reopened).Tables("Customer").Select().Select(Function(row) row("Phone")))
+    End Sub
+
+    <Theory>
+    <InlineData(DialogResult.Yes, "Fiesta")>
+    <InlineData(DialogResult.No, "Focus")>
+    Public Sub Close_WithChanges_AsksAndSavesOnlyOnYes(ByVal reply As DialogResult, ByVal savedModel As String)
+        Click(form.editButton)
+        Type(form.ModelTextBox, "Fiesta")
+        Click(form.saveButton)
+        Assert.Equal("Save Changes?", Answer(reply, AddressOf form.Close))
+        Assert.True(form.IsDisposed)
+        AssertShows(OpenForm(), "1 of 2", "A1 Ford " & savedModel & " S")
+    End Sub
+
+    <Fact>
+    Public Sub FileExit_ClosesTheForm()
+        form.ExitToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    'the grid adds a row through its binding source and commits it when the user leaves it
+    <Fact>
+    Public Sub Customer_AddedForTheVehicle_IsSavedWithIt()
+        Click(form.nextButton)
+        Dim customerBS = CType(form.CustomerDataGridView1.DataSource, BindingSource)
+        Dim added = CType(customerBS.AddNew(), DataRowView)
+        added("LName") = "Brown"
+        added("Phone") = "555-0103"
+        added.EndEdit()
+        form.SaveToolStripMenuItem.PerformClick()
+        Dim reopened = OpenForm()
+        Click(reopened.nextButton)
+        Assert.Equal({"555-0102", "555-0103"}, Customers(reopened))
+    End Sub
+
+    <Theory>
+    <InlineData("Inv_IDTextBox", "Required field, InvID.")>
+    <InlineData("Manuf_NameTextBox", "Required field, Manuf Name.")>
+    <InlineData("ModelTextBox", "Required field, Model.")>
+    <InlineData("CarSizeTextBox", "Required field, Car Size.")>
+    Public Sub EmptyRequiredField_ShowsItsError(ByVal boxName As String, ByVal message As String)
+        Dim box = CType(form.Controls(boxName), TextBox)
+        Click(form.editButton)
+        Type(box, "")
+        form.saveButton.Focus()
+        Assert.Equal(message, form.ErrorProvider.GetError(box))
+    End Sub
+
+    <Fact>
+    Public Sub CancelAfterAdd_DropsTheNewRow()
+        Click(form.deleteButton)
+        Click(form.deleteButton)
+        Click(form.addButton)
+        Type(form.Inv_IDTextBox, "C3")
+        Click(form.editButton)
+        Assert.Equal(0, Cars(form).Tables("Vehicle").Select().Length)
+        Assert.Equal("0 of 0", form.recordDetailsLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Delete_OnAnEmptyTable_WarnsEmptyTable()
+        Click(form.deleteButton)
+        Click(form.deleteButton)
+        Assert.Equal("Empty Table", Answer(DialogResult.OK, AddressOf form.deleteButton.PerformClick))
+        Assert.Equal("0 of 0", form.recordDetailsLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FileSave_WhileARecordIsOpen_WarnsAndSendsNothing()
+        Click(form.editButton)
+        Type(form.ModelTextBox, "Fiesta")
+        Type(form.CarSizeTextBox, "M")
+        Assert.Equal("Finish Changes First", Answer(DialogResult.OK, AddressOf form.SaveToolStripMenuItem.PerformClick))
+        AssertShows(OpenForm(), "1 of 2", "A1 Ford Focus S")
+    End Sub
+
+    <Fact>
+    Public Sub FileSave_WithTheServiceUnreachable_ShowsDatabaseSaveError()
+        Dim service As Object = GetType(vehicleForm).GetField("aVehicleCustomersService", _
+            Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
+        service.Url = "http://localhost:1/DataService/VehicleCustomersService.asmx"
+        Click(form.deleteButton)
+        Assert.Equal("Database Save Error", Answer(DialogResult.OK, AddressOf form.SaveToolStripMenuItem.PerformClick))
+    End Sub
+End Class
