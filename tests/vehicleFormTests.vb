@@ -172,7 +172,8 @@ Public Class vehicleFormTests
         Assert.True(form.IsDisposed)
     End Sub
 
-    'the grid adds a row through its binding source and commits it when the user leaves it
+    'Mono's grid throws when a row is started in it, so the row is added as the grid adds it:
+    'through its binding source, committed when the user leaves it
     <Fact>
     Public Sub Customer_AddedForTheVehicle_IsSavedWithIt()
         Click(form.nextButton)
