@@ -44,6 +44,9 @@ Public Class vehicleForm
         ' that vehicle's customers. The relation name must exist in the dataset the service
         ' returns.
         customerBS.DataMember = "FK_Vehicle_Customer"
+        ' Mono hands a new vehicle's customers to the grid before it brings the position inside
+        ' them; Refresh brings it inside first.
+        AddHandler customerBS.CurrencyManager.MetaDataChanged, AddressOf customerBS_MetaDataChanged
 
 
         ' OnValidation writes a value to the row only after its Validating handler passes. An
@@ -52,6 +55,11 @@ Public Class vehicleForm
         Manuf_NameTextBox.DataBindings.Add("text", vehicleBS, "Manuf_Name", False, DataSourceUpdateMode.OnValidation)
         ModelTextBox.DataBindings.Add("text", vehicleBS, "Model", False, DataSourceUpdateMode.OnValidation)
         CarSizeTextBox.DataBindings.Add("text", vehicleBS, "CarSize", False, DataSourceUpdateMode.OnValidation)
+        ' Mono's Binding overwrites e.Cancel on Validating, so each check runs again after it.
+        AddHandler Inv_IDTextBox.Validating, AddressOf Inv_IDTextBox_Validating
+        AddHandler Manuf_NameTextBox.Validating, AddressOf Manuf_NameTextBox_Validating
+        AddHandler ModelTextBox.Validating, AddressOf ModelTextBox_Validating
+        AddHandler CarSizeTextBox.Validating, AddressOf CarSizeTextBox_Validating
 
 
         Me.CustomerDataGridView1.DataSource = customerBS
@@ -131,6 +139,8 @@ Public Class vehicleForm
         ' Navigation stays off while a record is open, so the position cannot change mid-edit.
         navigateGroupBox.Enabled = False
         vehicleBS.AddNew()
+        ' Mono's AddNew does not move to the new row.
+        vehicleBS.MoveLast()
         Inv_IDTextBox.Focus()
         saveButton.Enabled = True
         deleteButton.Enabled = False
@@ -155,6 +165,8 @@ Public Class vehicleForm
         ' The button caption is the mode flag, and saveDBChanges reads it too. Renaming either
         ' caption breaks both checks.
         If editButton.Text = "&Edit" Then
+            ' Mono's Binding begins no edit on the row, so CancelEdit would have nothing to undo.
+            If vehicleBS.Current IsNot Nothing Then CType(vehicleBS.Current, DataRowView).BeginEdit()
             offReadOnly()
             navigateGroupBox.Enabled = False
             Inv_IDTextBox.Focus()
@@ -165,6 +177,8 @@ Public Class vehicleForm
         Else
             ' For a row begun with AddNew, this removes the new row.
             vehicleBS.CancelEdit()
+            ' Mono raises no PositionChanged when the new row goes.
+            VehicleBS_PositionChanged(sender, e)
             editButton.Text = "&Edit"
             onReadOnly()
             ErrorProvider.Clear()
@@ -232,6 +246,12 @@ Public Class vehicleForm
 
         Me.Close()
 
+    End Sub
+
+    Private Sub customerBS_MetaDataChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If customerBS.Position >= customerBS.Count Then
+            customerBS.CurrencyManager.Refresh()
+        End If
     End Sub
 
     Private Sub VehicleBS_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
