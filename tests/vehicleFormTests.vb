@@ -7,13 +7,12 @@ Public Class vehicleFormTests
 
     Private form As vehicleForm
 
-    'each test starts from two vehicles, A1 and B2, with one customer each
+    'each test starts from two vehicles: A1 with one customer, B2 with none
     Public Sub New()
         Dim cars As New CarsDataSet1()
         Dim a1 = cars.Vehicle.AddVehicleRow("A1", "Ford", "Focus", "S")
-        Dim b2 = cars.Vehicle.AddVehicleRow("B2", "Honda", "Accord", "M")
+        cars.Vehicle.AddVehicleRow("B2", "Honda", "Accord", "M")
         cars.Customer.AddCustomerRow("Smith", "Ann", "555-0101", "1 Main St", "Austin", "TX", "78701", a1, "D111", #1/5/2026#)
-        cars.Customer.AddCustomerRow("Jones", "Bob", "555-0102", "2 Elm St", "Dallas", "TX", "75201", b2, "D222", #2/6/2026#)
         Directory.CreateDirectory(Path.GetDirectoryName(carsFile))
         cars.WriteXml(carsFile)
         form = OpenForm()
@@ -48,10 +47,10 @@ Public Class vehicleFormTests
         box.Text = text
     End Sub
 
-    'clicks as a user does: the button takes the focus, so the box left is validated first
+    'clicks as a user does: the button takes the focus, so the box left is validated first, and
+    'a box that fails keeps the focus and the click does not happen
     Private Sub Click(ByVal button As Button)
-        button.Focus()
-        button.PerformClick()
+        If button.Focus() Then button.PerformClick()
         Application.DoEvents()
     End Sub
 
@@ -90,9 +89,10 @@ Public Class vehicleFormTests
     Public Sub Navigate_MovesAndWrapsAround()
         Click(form.lastButton)
         AssertShows(form, "2 of 2", "B2 Honda Accord M")
-        Assert.Equal({"555-0102"}, Customers(form))
+        Assert.Empty(Customers(form))
         Click(form.firstButton)
         AssertShows(form, "1 of 2", "A1 Ford Focus S")
+        Assert.Equal({"555-0101"}, Customers(form))
         Click(form.previousButton)
         AssertShows(form, "2 of 2", "B2 Honda Accord M")
         Click(form.previousButton)
@@ -103,42 +103,42 @@ Public Class vehicleFormTests
         AssertShows(form, "1 of 2", "A1 Ford Focus S")
     End Sub
 
-    'Mono's BindingSource.AddNew moves to the new row only when the list was empty
     <Fact>
     Public Sub Add_SaveKeepsTheNewVehicle()
-        Click(form.deleteButton)
-        Click(form.deleteButton)
         Click(form.addButton)
         Type(form.Inv_IDTextBox, "C3")
         Type(form.Manuf_NameTextBox, "Kia")
         Type(form.ModelTextBox, "Rio")
         Type(form.CarSizeTextBox, "L")
         Click(form.saveButton)
-        AssertShows(form, "1 of 1", "C3 Kia Rio L")
+        AssertShows(form, "3 of 3", "C3 Kia Rio L")
         Assert.True(form.navigateGroupBox.Enabled)
         Assert.True(form.Inv_IDTextBox.ReadOnly)
+        Click(form.firstButton)
+        AssertShows(form, "1 of 3", "A1 Ford Focus S")
     End Sub
 
     <Fact>
     Public Sub Edit_CancelPutsTheOldValueBackAndSaveKeepsTheChange()
-        Click(form.editButton)
-        Type(form.ModelTextBox, "Escort")
-        Type(form.CarSizeTextBox, "M")
-        Click(form.editButton)
-        AssertShows(form, "1 of 2", "A1 Ford Focus S")
-        Click(form.editButton)
-        Type(form.ModelTextBox, "Fiesta")
-        Click(form.saveButton)
         Click(form.nextButton)
+        Click(form.editButton)
+        Type(form.ModelTextBox, "Civic")
+        Type(form.CarSizeTextBox, "L")
+        Click(form.editButton)
+        AssertShows(form, "2 of 2", "B2 Honda Accord M")
+        Click(form.editButton)
+        Type(form.ModelTextBox, "Civic")
+        Click(form.saveButton)
         Click(form.firstButton)
-        AssertShows(form, "1 of 2", "A1 Ford Fiesta S")
+        Click(form.lastButton)
+        AssertShows(form, "2 of 2", "B2 Honda Civic M")
     End Sub
 
     <Fact>
     Public Sub Delete_RemovesTheVehicleWithItsCustomers()
         Click(form.deleteButton)
         AssertShows(form, "1 of 1", "B2 Honda Accord M")
-        Assert.Equal({"555-0102"}, Cars(form).Tables("Customer").Select().Select(Function(row) row("Phone")))
+        Assert.Empty(Cars(form).Tables("Customer").Select())
     End Sub
 
     <Fact>
@@ -172,11 +172,10 @@ Public Class vehicleFormTests
         Assert.True(form.IsDisposed)
     End Sub
 
-    'Mono's grid throws when a row is started in it, so the row is added as the grid adds it:
-    'through its binding source, committed when the user leaves it
+    'Mono's grid throws when a row typed into its new row is left, so the row is added as the
+    'grid adds it: through its binding source, committed when the user leaves it
     <Fact>
     Public Sub Customer_AddedForTheVehicle_IsSavedWithIt()
-        Click(form.nextButton)
         Dim customerBS = CType(form.CustomerDataGridView1.DataSource, BindingSource)
         Dim added = CType(customerBS.AddNew(), DataRowView)
         added("LName") = "Brown"
@@ -184,8 +183,7 @@ Public Class vehicleFormTests
         added.EndEdit()
         form.SaveToolStripMenuItem.PerformClick()
         Dim reopened = OpenForm()
-        Click(reopened.nextButton)
-        Assert.Equal({"555-0102", "555-0103"}, Customers(reopened))
+        Assert.Equal({"555-0101", "555-0103"}, Customers(reopened))
     End Sub
 
     <Theory>
@@ -193,23 +191,23 @@ Public Class vehicleFormTests
     <InlineData("Manuf_NameTextBox", "Required field, Manuf Name.")>
     <InlineData("ModelTextBox", "Required field, Model.")>
     <InlineData("CarSizeTextBox", "Required field, Car Size.")>
-    Public Sub EmptyRequiredField_ShowsItsError(ByVal boxName As String, ByVal message As String)
+    Public Sub EmptyRequiredField_ShowsItsErrorAndKeepsTheRecordOpen(ByVal boxName As String, ByVal message As String)
         Dim box = CType(form.Controls(boxName), TextBox)
         Click(form.editButton)
         Type(box, "")
-        form.saveButton.Focus()
+        Click(form.saveButton)
         Assert.Equal(message, form.ErrorProvider.GetError(box))
+        Assert.True(box.Focused)
+        Assert.True(form.saveButton.Enabled)
     End Sub
 
     <Fact>
     Public Sub CancelAfterAdd_DropsTheNewRow()
-        Click(form.deleteButton)
-        Click(form.deleteButton)
         Click(form.addButton)
         Type(form.Inv_IDTextBox, "C3")
         Click(form.editButton)
-        Assert.Equal(0, Cars(form).Tables("Vehicle").Select().Length)
-        Assert.Equal("0 of 0", form.recordDetailsLabel.Text)
+        Assert.Equal(2, Cars(form).Tables("Vehicle").Select().Length)
+        AssertShows(form, "2 of 2", "B2 Honda Accord M")
     End Sub
 
     <Fact>
