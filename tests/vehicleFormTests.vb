@@ -154,6 +154,18 @@ Public Class vehicleFormTests
         Assert.Equal({"555-0101"}, Cars(reopened).Tables("Customer").Select().Select(Function(row) row("Phone")))
     End Sub
 
+    'the cell is not left: a menu click does not take the focus from it
+    <Fact>
+    Public Sub FileSave_WhileACustomerCellIsStillBeingEdited_SendsTheEdit()
+        Dim grid = form.CustomerDataGridView1
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(0).Cells(form.Phone.Index)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "555-0199"
+        form.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal({"555-0199"}, Customers(OpenForm()))
+    End Sub
+
     <Theory>
     <InlineData(DialogResult.Yes, "Fiesta")>
     <InlineData(DialogResult.No, "Focus")>

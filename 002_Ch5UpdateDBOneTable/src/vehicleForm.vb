@@ -196,9 +196,10 @@ Public Class vehicleForm
         'if record is in progress of editing, prompt and do not save
         If Not editButton.Text = "&Cancel" Then
             Try
-                ' Any edit not ended by Save is discarded before the dataset is sent.
-                vehicleBS.CancelEdit()
-                customerBS.CancelEdit()
+                ' Ends any edit still open, a grid cell too, so the dataset sent holds it.
+                vehicleBS.EndEdit()
+                CustomerDataGridView1.EndEdit()
+                customerBS.EndEdit()
 
                 Me.aVehicleCustomersService.saveCarsDataset(Me.carsDataSet)
 
