@@ -194,6 +194,8 @@ Public Class vehicleFormTests
         added("Phone") = "555-0103"
         added.EndEdit()
         form.SaveToolStripMenuItem.PerformClick()
+        'a second save would send the saved row as added again
+        Assert.Empty(Cars(form).Tables("Customer").Select("", "", DataViewRowState.Added))
         Dim reopened = OpenForm()
         Assert.Equal({"555-0101", "555-0103"}, Customers(reopened))
     End Sub

@@ -202,6 +202,7 @@ Public Class vehicleForm
                 customerBS.EndEdit()
 
                 Me.aVehicleCustomersService.saveCarsDataset(Me.carsDataSet)
+                Me.carsDataSet.AcceptChanges()
 
             Catch ex
                 MessageBox.Show("The following DB Error occurred when saving: " & ex.Message, _
