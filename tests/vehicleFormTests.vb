@@ -54,15 +54,14 @@ Public Class vehicleFormTests
         Application.DoEvents()
     End Sub
 
-    'runs the action and answers the message box it shows; returns the box's caption
+    'runs the action and answers each message box it shows; returns their captions
     Private Function Answer(ByVal reply As DialogResult, ByVal action As Action) As String
-        Dim caption As String = Nothing
+        Dim captions As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If box.Modal Then
-                                           timer.Stop()
-                                           caption = box.Text
+                                       If box.Modal AndAlso box.DialogResult = DialogResult.None Then
+                                           captions.Add(box.Text)
                                            box.DialogResult = reply
                                        End If
                                    Next
@@ -70,7 +69,7 @@ Public Class vehicleFormTests
         timer.Start()
         action()
         timer.Stop()
-        Return caption
+        Return String.Join(", ", captions)
     End Function
 
     Private Sub AssertShows(ByVal shown As vehicleForm, ByVal record As String, ByVal fields As String)
@@ -242,11 +241,26 @@ Public Class vehicleFormTests
     End Sub
 
     <Fact>
+    Public Sub Close_AnsweringYesWhileARecordIsOpen_WarnsAndKeepsTheFormOpen()
+        Click(form.editButton)
+        Type(form.ModelTextBox, "Fiesta")
+        Click(form.saveButton)
+        Click(form.editButton)
+        Assert.Equal("Save Changes?, Finish Changes First", Answer(DialogResult.Yes, AddressOf form.Close))
+        Assert.False(form.IsDisposed)
+        AssertShows(form, "1 of 2", "A1 Ford Fiesta S")
+    End Sub
+
+    <Fact>
     Public Sub FileSave_WithTheServiceUnreachable_ShowsDatabaseSaveError()
         Dim service As Object = GetType(vehicleForm).GetField("aVehicleCustomersService", _
             Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
         service.Url = "http://localhost:1/DataService/VehicleCustomersService.asmx"
         Click(form.deleteButton)
         Assert.Equal("Database Save Error", Answer(DialogResult.OK, AddressOf form.SaveToolStripMenuItem.PerformClick))
+        'nothing was saved, so closing with Yes keeps the form and its changes
+        Assert.Equal("Save Changes?, Database Save Error", Answer(DialogResult.Yes, AddressOf form.Close))
+        Assert.False(form.IsDisposed)
+        Assert.Equal("1 of 1", form.recordDetailsLabel.Text)
     End Sub
 End Class

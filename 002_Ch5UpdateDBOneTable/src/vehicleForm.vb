@@ -17,9 +17,10 @@ Public Class vehicleForm
             result = MessageBox.Show("Do you wish to save your changes?", "Save Changes?", MessageBoxButtons.YesNo, _
                                      MessageBoxIcon.Question)
             If result = DialogResult.Yes Then
-                ' If a record is still in edit mode, saveDBChanges only warns, and the form closes
-                ' without saving.
+                ' If a record is still in edit mode, or the save fails, saveDBChanges only warns;
+                ' the changes are still there, so the form stays open.
                 saveDBChanges()
+                e.Cancel = carsDataSet.HasChanges
             End If
         End If
     End Sub
