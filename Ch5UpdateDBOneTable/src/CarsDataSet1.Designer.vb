@@ -680,8 +680,7 @@ Public Class CarsDataSet1
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddVehicleRow(ByVal Inv_ID As String, ByVal Manuf_Name As String, ByVal Model As String, ByVal CarSize As String) As VehicleRow
             Dim rowVehicleRow As VehicleRow = CType(Me.NewRow,VehicleRow)
-            Dim columnValuesArray() As Object = New Object() {Inv_ID, Manuf_Name, Model, CarSize}
-            rowVehicleRow.ItemArray = columnValuesArray
+            rowVehicleRow.ItemArray = New Object() {Inv_ID, Manuf_Name, Model, CarSize}
             Me.Rows.Add(rowVehicleRow)
             Return rowVehicleRow
         End Function
